@@ -1,0 +1,58 @@
+Imports Microsoft.Win32
+
+
+Public Class others
+    
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If optimizebox.Checked = True Then
+            ProgressBar1.Maximum = 40
+            ProgressBar1.Minimum = 0
+            ProgressBar1.Enabled = True
+            ProgressBar1.Value = 10
+            Dim install As String = "HKEY_CURRENT_USER"
+            Dim strsubkey As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\VisualEffects"
+            Dim Key As String = install & "\" & strsubkey
+            ProgressBar1.Value = 30
+            ' SetValue reads the hive from the start of the key path and creates the subkey if
+            ' absent; an Integer is stored as REG_DWORD.
+            Registry.SetValue(Key, "VisualFXSetting", 2)
+            ProgressBar1.Value = 40
+        End If
+        If increasemaxbox.Checked = True Then
+            Dim RegisterKey As RegistryKey
+            RegisterKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings", False)
+            If RegisterKey IsNot Nothing Then
+                ' Maximum is not reset here, so 20 and 40 stay in range only because Maximum is 40
+                ' from the designer or an earlier branch; a Value above Maximum throws.
+                ProgressBar1.Value = 20
+                ' CreateSubKey opens the existing key for writing or creates it.
+                Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings").SetValue("MaxConnectionsPer1_0Server", 12, RegistryValueKind.DWord)
+                Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings").SetValue("MaxConnectionsPerServer", 12, RegistryValueKind.DWord)
+                ProgressBar1.Value = 40
+            Else
+                Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings").SetValue("MaxConnectionsPer1_0Server", 12, RegistryValueKind.DWord)
+                Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings").SetValue("MaxConnectionsPerServer", 12, RegistryValueKind.DWord)
+                ProgressBar1.Value = 40
+            End If
+
+        End If
+        If enablesecuritybox.Checked = True Then
+            ProgressBar1.Maximum = 40
+            ProgressBar1.Minimum = 0
+            ProgressBar1.Enabled = True
+            ProgressBar1.Value = 10
+            Dim install As String = "HKEY_LOCAL_MACHINE"
+            Dim strsubkey As String = "SYSTEM\CurrentControlSet\services\wscsvc"
+            Dim Key As String = install & "\" & strsubkey
+            ProgressBar1.Value = 30
+            ' Writing under HKEY_LOCAL_MACHINE needs administrator rights; without them this
+            ' throws and the bar stays at 30. Start = 2 makes the service start automatically.
+            Registry.SetValue(Key, "Start", 2)
+            ProgressBar1.Value = 40
+        End If
+    End Sub
+
+    Private Sub others_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class
