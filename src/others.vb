@@ -52,6 +52,15 @@ Public Class others
         End If
     End Sub
 
+    Private Sub enablesecuritybox_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles enablesecuritybox.MouseHover
+        information.Label8.Visible = True
+        information.Show()
+    End Sub
+
+    Private Sub enablesecuritybox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles enablesecuritybox.MouseLeave
+        information.Hide()
+    End Sub
+
     Private Sub others_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub

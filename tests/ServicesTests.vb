@@ -2,6 +2,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class ServicesTests
+    Inherits FormsTest
 
     <Fact>
     Public Sub CheckAllTicksAndClearsEveryServiceBox()
