@@ -19,7 +19,7 @@ Public MustInherit Class FormsTest
         Return Forms.Form1
     End Function
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Forms.Form1 = Nothing
         Forms.services = Nothing
         Forms.others = Nothing

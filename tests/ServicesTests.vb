@@ -4,6 +4,27 @@
 Public Class ServicesTests
     Inherits FormsTest
 
+    ' A folder of this computer's services for the stand-in service manager, as SERVICES_DIR names it.
+    Private ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+
+    Private Function OpenServicesWithRunning(ParamArray names As String()) As services
+        For Each name In names
+            File.WriteAllText(Path.Combine(Folder, name), "Running")
+        Next
+        Environment.SetEnvironmentVariable("SERVICES_DIR", Folder)
+        Start().Button1.PerformClick()
+        Return Forms.services
+    End Function
+
+    Private Function Status(name As String) As String
+        Return File.ReadAllText(Path.Combine(Folder, name))
+    End Function
+
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
+        Directory.Delete(Folder, True)
+    End Sub
+
     <Fact>
     Public Sub CheckAllTicksAndClearsEveryServiceBox()
         Using form As New services()
@@ -17,6 +38,35 @@ Public Class ServicesTests
             form.CheckBox13.Checked = False
             Assert.All(boxes, Sub(box) Assert.False(box.Checked))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub DisableStopsExactlyTheTickedServices()
+        Dim form = OpenServicesWithRunning("iphlpsvc", "Dnscache", "Fax", "WSearch", "SCardSvr")
+        form.disableIPbox.Checked = True
+        form.CheckBox11.Checked = True
+        form.CheckBox9.Checked = True
+
+        form.Button1.PerformClick()
+
+        Assert.Equal({"Stopped", "Stopped", "Stopped", "Running", "Running"},
+                     {"iphlpsvc", "Dnscache", "Fax", "WSearch", "SCardSvr"}.Select(AddressOf Status))
+        Assert.Equal(40, form.ProgressBar1.Value)
+    End Sub
+
+    <Fact>
+    Public Sub DisablePassesOverAMissingServiceAndStopsTheRest()
+        Dim form = OpenServicesWithRunning("iphlpsvc", "Fax")
+        form.disableIPbox.Checked = True
+        form.CheckBox11.Checked = True
+        form.CheckBox9.Checked = True
+
+        form.Button1.PerformClick()
+
+        Assert.Equal("Stopped", Status("iphlpsvc"))
+        Assert.Equal("Stopped", Status("Fax"))
+        Assert.False(File.Exists(Path.Combine(Folder, "Dnscache")))
+        Assert.Equal(40, form.ProgressBar1.Value)
     End Sub
 
 End Class
