@@ -22,16 +22,17 @@ Public Class others
             Dim RegisterKey As RegistryKey
             RegisterKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings", False)
             If RegisterKey IsNot Nothing Then
+                RegisterKey.Close()
                 ' Maximum is not reset here, so 20 and 40 stay in range only because Maximum is 40
                 ' from the designer or an earlier branch; a Value above Maximum throws.
                 ProgressBar1.Value = 20
-                ' CreateSubKey opens the existing key for writing or creates it.
-                Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings").SetValue("MaxConnectionsPer1_0Server", 12, RegistryValueKind.DWord)
-                Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings").SetValue("MaxConnectionsPerServer", 12, RegistryValueKind.DWord)
+                ' SetValue opens the existing key for writing or creates it, and closes it again.
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MaxConnectionsPer1_0Server", 12, RegistryValueKind.DWord)
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MaxConnectionsPerServer", 12, RegistryValueKind.DWord)
                 ProgressBar1.Value = 40
             Else
-                Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings").SetValue("MaxConnectionsPer1_0Server", 12, RegistryValueKind.DWord)
-                Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings").SetValue("MaxConnectionsPerServer", 12, RegistryValueKind.DWord)
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MaxConnectionsPer1_0Server", 12, RegistryValueKind.DWord)
+                Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", "MaxConnectionsPerServer", 12, RegistryValueKind.DWord)
                 ProgressBar1.Value = 40
             End If
 

@@ -30,16 +30,16 @@ Public Class services
 
         ProgressBar1.Value = 30
 
-        ' Any exception is discarded, so a service that is missing, already stopped, or that the
-        ' process lacks rights to stop shows no message. Stop sends the stop request and returns
+        ' Any exception's message is shown, so a service that is missing, already stopped, or that
+        ' the process lacks rights to stop is reported. Stop sends the stop request and returns
         ' without waiting for the Stopped state.
         Try
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ' The bar ends full here, so with several boxes ticked it climbs from 10 to 40 once per
         ' service instead of adding up. For example, three ticks give three full sweeps.
@@ -67,9 +67,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default
@@ -95,9 +95,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default
@@ -123,9 +123,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default
@@ -151,9 +151,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default
@@ -179,9 +179,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default
@@ -207,9 +207,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default
@@ -235,9 +235,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default
@@ -263,9 +263,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default
@@ -291,9 +291,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default
@@ -319,9 +319,9 @@ Public Class services
             sc.Stop()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
+        sc.Dispose()
 
         ProgressBar1.Value = 40
         Me.Cursor = Cursors.Default

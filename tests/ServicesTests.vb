@@ -20,6 +20,22 @@ Public Class ServicesTests
         Return File.ReadAllText(Path.Combine(Folder, name))
     End Function
 
+    ' Presses the button, closing each message box that it shows; returns how many it showed.
+    Private Shared Function ClickClosingMessages(button As Button) As Integer
+        Dim shown As New List(Of Form)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso Not shown.Contains(f)).ToList()
+                                           shown.Add(box)
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            button.PerformClick()
+        End Using
+        Return shown.Count
+    End Function
+
     Public Overrides Sub Dispose()
         MyBase.Dispose()
         Directory.Delete(Folder, True)
@@ -47,7 +63,7 @@ Public Class ServicesTests
         form.CheckBox11.Checked = True
         form.CheckBox9.Checked = True
 
-        form.Button1.PerformClick()
+        Assert.Equal(0, ClickClosingMessages(form.Button1))
 
         Assert.Equal({"Stopped", "Stopped", "Stopped", "Running", "Running"},
                      {"iphlpsvc", "Dnscache", "Fax", "WSearch", "SCardSvr"}.Select(AddressOf Status))
@@ -55,13 +71,13 @@ Public Class ServicesTests
     End Sub
 
     <Fact>
-    Public Sub DisablePassesOverAMissingServiceAndStopsTheRest()
+    Public Sub DisableReportsAMissingServiceAndStopsTheRest()
         Dim form = OpenServicesWithRunning("iphlpsvc", "Fax")
         form.disableIPbox.Checked = True
         form.CheckBox11.Checked = True
         form.CheckBox9.Checked = True
 
-        form.Button1.PerformClick()
+        Assert.Equal(1, ClickClosingMessages(form.Button1))
 
         Assert.Equal("Stopped", Status("iphlpsvc"))
         Assert.Equal("Stopped", Status("Fax"))

@@ -1,10 +1,11 @@
 ' Stand-in for the Windows service manager, which this machine lacks: System.ServiceProcess's
-' ServiceController with only the members that services.vb calls. A service of this computer is a
-' file named after its service name in the folder that the environment variable SERVICES_DIR names;
-' its text is its status, "Running" or "Stopped".
+' ServiceController with only the members that services.vb calls (Dispose comes from Component, as
+' on Windows). A service of this computer is a file named after its service name in the folder that
+' the environment variable SERVICES_DIR names; its text is its status, "Running" or "Stopped".
 Namespace Global.System.ServiceProcess
 
     Public Class ServiceController
+        Inherits ComponentModel.Component
 
         Public Property MachineName As String
         Public Property ServiceName As String
