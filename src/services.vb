@@ -8,7 +8,7 @@ Public Class services
     ''' <summary>
     ''' Stops the IP Helper service, stepping the bar from 10 to 40 around the call.
     ''' </summary>
-    Private Sub publicip()
+    Private Sub iphelper()
         ' The range is reset on every call, and Value is only ever set to multiples of 10 up to
         ' 40. Lowering Maximum below 40 would make the last assignment throw
         ' ArgumentOutOfRangeException.
@@ -335,7 +335,7 @@ Public Class services
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
         If disableIPbox.Checked = True Then
-            publicip()
+            iphelper()
         End If
 
         If CheckBox4.Checked = True Then
