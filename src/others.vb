@@ -9,13 +9,10 @@ Public Class others
             ProgressBar1.Minimum = 0
             ProgressBar1.Enabled = True
             ProgressBar1.Value = 10
-            Dim install As String = "HKEY_CURRENT_USER"
-            Dim strsubkey As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\VisualEffects"
-            Dim Key As String = install & "\" & strsubkey
             ProgressBar1.Value = 30
             ' SetValue reads the hive from the start of the key path and creates the subkey if
             ' absent; an Integer is stored as REG_DWORD.
-            Registry.SetValue(Key, "VisualFXSetting", 2)
+            Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\VisualEffects", "VisualFXSetting", 2)
             ProgressBar1.Value = 40
         End If
         If increasemaxbox.Checked = True Then
@@ -42,13 +39,10 @@ Public Class others
             ProgressBar1.Minimum = 0
             ProgressBar1.Enabled = True
             ProgressBar1.Value = 10
-            Dim install As String = "HKEY_LOCAL_MACHINE"
-            Dim strsubkey As String = "SYSTEM\CurrentControlSet\services\wscsvc"
-            Dim Key As String = install & "\" & strsubkey
             ProgressBar1.Value = 30
             ' Writing under HKEY_LOCAL_MACHINE needs administrator rights; without them this
             ' throws and the bar stays at 30. Start = 2 makes the service start automatically.
-            Registry.SetValue(Key, "Start", 2)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\services\wscsvc", "Start", 2)
             ProgressBar1.Value = 40
         End If
     End Sub
